@@ -8,14 +8,6 @@ Partial Public Class eBayAPIInterfaceService
     Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
     
     ''' <summary>
-    ''' One header object per client instance, sent with every operation in this class. Set it
-    ''' before the first call. Because the header is declared InOut, the framework writes the
-    ''' header from each response back into this property, so its contents can change after any
-    ''' call.
-    ''' </summary>
-    Public Property RequesterCredentials() As CustomSecurityHeaderType
-    
-    ''' <summary>
     ''' Bare parameter style sends the request object itself as the SOAP body element, with no
     ''' wrapper element. The XmlElement names and the namespace on the parameter and return
     ''' value must match the service schema exactly, or the request is rejected or the response
