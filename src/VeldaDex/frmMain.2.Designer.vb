@@ -1,5 +1,6 @@
 Imports VeldaDex.com.ebay.developer
 Namespace Global.VeldaDex
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
 
@@ -58,5 +59,42 @@ Partial Class frmMain
     Friend WithEvents MotorsTableAdapter As Global.VeldaDex.VeldadexDataSetTableAdapters.MotorsTableAdapter
     Friend WithEvents SysBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents SysTableAdapter As Global.VeldaDex.VeldadexDataSetTableAdapters.SysSetupTableAdapter
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents mnuView As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWatch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnueBay As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVeldadex As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMyeBay As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLists As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuList0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuList1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblSubTitle As System.Windows.Forms.Label
+    Friend WithEvents btnBid As System.Windows.Forms.Button
+    Friend WithEvents btnDetail As System.Windows.Forms.Button
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents lblItemNumber As System.Windows.Forms.Label
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnClearList As System.Windows.Forms.Button
+    Friend WithEvents btnRemove As System.Windows.Forms.Button
+    Friend WithEvents lvwPrevious As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents btnViewPrev As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents piceBayLogo As System.Windows.Forms.PictureBox
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 End Class
 End Namespace
