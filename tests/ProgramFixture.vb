@@ -85,6 +85,22 @@ Public Class ProgramFixture
         Return form
     End Function
 
+    ' Clicks Search and waits until the background search has filled the results.
+    Friend Shared Sub Search(ByVal form As frmMain)
+        form.btnSearch.PerformClick()
+        WaitFor(Function() Not form.BackgroundWorker1.IsBusy)
+        Application.DoEvents()
+    End Sub
+
+    ' The row of the results list that shows the given item.
+    Friend Shared Function ResultRow(ByVal form As frmMain, ByVal itemID As String) As ListViewItem
+        Return form.lvwResults.Items.Cast(Of ListViewItem)().Single(Function(row) CType(row.Tag, ItemType).ItemID = itemID)
+    End Function
+
+    Public Shared Function LastBrowserUrl() As String
+        Return IO.File.ReadAllLines(BrowserLog).Last()
+    End Function
+
     Public Shared Sub WaitFor(ByVal done As Func(Of Boolean))
         Dim deadline As Date = Now.AddSeconds(60)
         Do Until done()
