@@ -13,10 +13,11 @@ Public Class CategoryTests
     Public Sub StartWithoutTokenSignsInAndStoresTheToken()
         ProgramFixture.ResetDatabase(Nothing)
         ProgramFixture.AnswerDialog("")
-        Using form As frmMain = ProgramFixture.OpenMain()
-        End Using
+        Dim form As frmMain = Nothing
+        Dim signInPage As String = ProgramFixture.OpenedUrl(Sub() form = ProgramFixture.OpenMain())
+        form.Dispose()
         Assert.StartsWith("TOKEN-", Stored().SysSetup(0).TokenID)
-        Assert.Contains("runame=YOUR_RU_NAME", ProgramFixture.LastBrowserUrl())
+        Assert.Contains("runame=YOUR_RU_NAME", signInPage)
     End Sub
 
     <Fact>

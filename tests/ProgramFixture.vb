@@ -97,8 +97,13 @@ Public Class ProgramFixture
         Return form.lvwResults.Items.Cast(Of ListViewItem)().Single(Function(row) CType(row.Tag, ItemType).ItemID = itemID)
     End Function
 
-    Public Shared Function LastBrowserUrl() As String
-        Return IO.File.ReadAllLines(BrowserLog).Last()
+    ' Runs the action and returns the URL that it opened in the browser stand-in.
+    Public Shared Function OpenedUrl(ByVal action As Action) As String
+        Dim lines As Func(Of String()) = Function() If(IO.File.Exists(BrowserLog), IO.File.ReadAllLines(BrowserLog), New String() {})
+        Dim before As Integer = lines().Length
+        action()
+        WaitFor(Function() lines().Length > before)
+        Return lines().Last()
     End Function
 
     Public Shared Sub WaitFor(ByVal done As Func(Of Boolean))
