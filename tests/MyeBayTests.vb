@@ -18,6 +18,7 @@ Public Class MyeBayTests
 
             form.mnuLists.PerformClick()
             Assert.Equal({"110000000001", "110000000003"}, Listed(form))
+            Assert.False(form.mnuWatch.Enabled)
         End Using
     End Sub
 
