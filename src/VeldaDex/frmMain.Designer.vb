@@ -503,7 +503,7 @@ Partial Class frmMain
         Me.lvwResults.Location = New System.Drawing.Point(3, 16)
         Me.lvwResults.MultiSelect = False
         Me.lvwResults.Name = "lvwResults"
-        Me.lvwResults.Scrollable = False
+        Me.lvwResults.Scrollable = True
         Me.lvwResults.ShowGroups = False
         Me.lvwResults.Size = New System.Drawing.Size(518, 331)
         Me.lvwResults.TabIndex = 20
