@@ -68,6 +68,10 @@ Public Class SearchTests
             form.rdoMax500.Checked = True
             Assert.Equal(241, Count(form))
             Assert.Equal(6.0, CType(form.lvwResults.Items(0).Tag, ItemType).SellingStatus.CurrentPrice.Value)
+            ' Rows past the list's visible area scroll into view.
+            form.lvwResults.Items(240).EnsureVisible()
+            Application.DoEvents()
+            Assert.True(form.lvwResults.TopItem.Index > 0)
         End Using
     End Sub
 
