@@ -1622,3 +1622,59 @@ Public Enum VeROReportPacketStatusCodeType
     '''<remarks/>
     CustomCode
 End Enum
+
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.42"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:ebay:apis:eBLBaseComponents")>  _
+Public Enum AccessRuleCurrentStatusCodeType
+    
+    ''' <summary>
+    ''' As the first member it has the value 0, so a field of this type that was never assigned
+    ''' reads as NotSet.
+    ''' </summary>
+    NotSet
+    
+    HourlyLimitExceeded
+    
+    DailyLimitExceeded
+    
+    PeriodicLimitExceeded
+    
+    HourlySoftLimitExceeded
+    
+    DailySoftLimitExceeded
+    
+    PeriodicSoftLimitExceeded
+    
+    '''<summary>
+    '''Nicht verwenden. Dient nur zum zukünftigen Erweitern. Wird in der WSDL nicht übergeben.
+    '''</summary>
+    CustomCode
+End Enum
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.42"),  _
+ System.SerializableAttribute(),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:ebay:apis:eBLBaseComponents")>  _
+Public Enum AccessRuleStatusCodeType
+    
+    '''<summary>
+    '''Die Regel ist ausgeschaltet und wird grundsätzlich nicht angewendet.
+    '''</summary>
+    RuleOff
+    
+    '''<summary>
+    '''Die Regel ist eingeschaltet.
+    '''</summary>
+    RuleOn
+    
+    '''<summary>
+    '''Die Aktion ist blockiert.
+    '''</summary>
+    ApplicationBlocked
+    
+    '''<summary>
+    '''Nicht verwenden. Dient nur zum zukünftigen Erweitern. Wird in der WSDL nicht übergeben.
+    '''</summary>
+    CustomCode
+End Enum

@@ -961,10 +961,3 @@ Public Delegate Sub VerifyAddItemCompletedEventHandler(ByVal sender As Object, B
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
 Public Delegate Sub VerifyAddSecondChanceItemCompletedEventHandler(ByVal sender As Object, ByVal e As VerifyAddSecondChanceItemCompletedEventArgs)
-
-Namespace Global.VeldaDex.com.belvirio.Email
-    
-    '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42")>  _
-    Public Delegate Sub SendEmailCompletedEventHandler(ByVal sender As Object, ByVal e As SendEmailCompletedEventArgs)
-End Namespace
